@@ -2,7 +2,7 @@ Imports System.Data.SQLite
 
 
 Public Class CriarUsuario
-    Dim sConnectionString As String = "Data Source=auth.db;Version=3;Password=DB_PASSWORD_PLACEHOLDER"
+    Dim sConnectionString As String = "Data Source=Auth.db;Version=3;Password=DB_PASSWORD_PLACEHOLDER"
     Dim Login As String
     Dim Senha As String
 
@@ -113,7 +113,7 @@ Public Class CriarUsuario
             End Using
 
             Dim conn2 As New SQLiteConnection
-            conn2.ConnectionString = "Data Source=auth.db;Version=3;Password=DB_PASSWORD_PLACEHOLDER"
+            conn2.ConnectionString = "Data Source=Auth.db;Version=3;Password=DB_PASSWORD_PLACEHOLDER"
             conn2.Open()
             conn2.ChangePassword("DB_PASSWORD_PLACEHOLDER")
             Dim command2 As SQLiteCommand = conn2.CreateCommand
