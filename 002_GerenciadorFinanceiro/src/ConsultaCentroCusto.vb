@@ -23,7 +23,7 @@ Public Class ConsultaCentroCusto
 
 
             ' A relative data source resolves against the process working directory.
-            sConnectionString = "Data Source=database.db;Version=3;Password=YOUR_DB_PASSWORD" ' Estabelecemos a string de conexão.
+            sConnectionString = "Data Source=database.db;Version=3;Password=<DB_PASSWORD>" ' Estabelecemos a string de conexão.
             Dim myConnection As New SQLiteConnection(sConnectionString) ' Instanciamos a conexão com um provider do tipo SQLiteConnection. 
             myConnection.Open()
             Dim myCommand As New SQLiteDataAdapter("Select * FROM CentroCusto", myConnection)
@@ -57,7 +57,7 @@ Public Class ConsultaCentroCusto
         Dim ID As Integer
         ID = DataGridView1.CurrentRow.Cells(0).Value.ToString()
 
-        Dim mySQLiteConnectionString = "Data Source=database.db;Version=3;Password=YOUR_DB_PASSWORD"
+        Dim mySQLiteConnectionString = "Data Source=database.db;Version=3;Password=<DB_PASSWORD>"
 
         Using connection As New SQLiteConnection(mySQLiteConnectionString)
 
@@ -78,7 +78,7 @@ Public Class ConsultaCentroCusto
 
                         VLAtual = reader.GetValue(0)
 
-                        If CBool(Consult = 0) Or IsDBNull(1) Then
+                        If reader.IsDBNull(1) Then
 
                             Consult = 1
                         Else
@@ -119,10 +119,10 @@ Public Class ConsultaCentroCusto
         Try
             Dim cnn As New SQLiteConnection
 
-            cnn.ConnectionString = "Data Source=database.db;Version=3;Password=YOUR_DB_PASSWORD"
+            cnn.ConnectionString = "Data Source=database.db;Version=3;Password=<DB_PASSWORD>"
             cnn.Open()
 
-            cnn.ChangePassword("YOUR_DB_PASSWORD")
+            cnn.ChangePassword("<DB_PASSWORD>")
 
             Dim cm1 As SQLiteCommand
             cm1 = cnn.CreateCommand
@@ -181,9 +181,9 @@ Public Class ConsultaCentroCusto
         Try
 
             Dim cnn As New SQLiteConnection
-            cnn.ConnectionString = "Data Source=database.db;Version=3;Password=YOUR_DB_PASSWORD"
+            cnn.ConnectionString = "Data Source=database.db;Version=3;Password=<DB_PASSWORD>"
             cnn.Open()
-            cnn.ChangePassword("YOUR_DB_PASSWORD")
+            cnn.ChangePassword("<DB_PASSWORD>")
 
             Dim cm1 As SQLiteCommand
             cm1 = cnn.CreateCommand
