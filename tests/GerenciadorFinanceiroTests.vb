@@ -219,4 +219,15 @@ Public Class GerenciadorFinanceiroTests
         Menu(f, "SairToolStripMenuItem")
         Assert.True(f.IsDisposed)
     End Sub
+
+    <Fact>
+    Sub TheBuildPutsTheGuideAndComprovantesBesideTheProgram()
+        ' tests/bin/<Configuration>/net48 has its program's build at 002_GerenciadorFinanceiro/src/bin/<Configuration>/net48.
+        Dim testes = Path.GetDirectoryName(GetType(GerenciadorFinanceiroTests).Assembly.Location)
+        Dim programa = Path.Combine(testes, "..", "..", "..", "..", "002_GerenciadorFinanceiro", "src", "bin", Path.GetFileName(Path.GetDirectoryName(testes)), "net48")
+        Assert.True(File.Exists(Path.Combine(programa, "GerenciadorFinanceiro.exe")))
+        ' The paths that the menu handlers Documentação and Comprovantes build.
+        Assert.True(File.Exists(programa & "\Documentação Guia.pdf"))
+        Assert.True(Directory.Exists(programa & "\Comprovantes"))
+    End Sub
 End Class
