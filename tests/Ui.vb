@@ -98,7 +98,7 @@ Public MustInherit Class UiTest
         If open IsNot Nothing Then Return open
         Dim app = Activator.CreateInstance(program.GetTypes().Single(Function(t) t.Name = "MyApplication"), True)
         app.GetType().GetMethod("OnCreateMainForm", Hidden).Invoke(app, Nothing)
-        Dim main = CType(app.GetType().GetProperty("MainForm", BindingFlags.NonPublic Or BindingFlags.Public Or BindingFlags.Instance).GetValue(app), Form)
+        Dim main = CType(app.GetType().GetProperty("MainForm", Hidden).GetValue(app), Form)
         shown = Messages(AddressOf main.Show)
         Return main
     End Function
