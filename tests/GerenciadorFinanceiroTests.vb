@@ -79,12 +79,13 @@ Public Class GerenciadorFinanceiroTests
     End Sub
 
     <Theory>
-    <InlineData("A Receber", 1200.0)>
-    <InlineData("A Pagar", 800.0)>
+    <InlineData("A Receber", 920.4)>
+    <InlineData("A Pagar", 79.6)>
     Sub CadastrarContasInsertsTheBillAndMovesVLAtual(classificacao As String, vlAtual As Double)
-        Fundo("Caixa", "1000")
-        Assert.Equal({"Conta cadastrada com sucesso"}, Conta(classificacao, "Caixa", "200"))
-        Assert.Equal({1L, classificacao, "Loja", "10/01/2027", "À vista", "Caixa", "Brasil", "1", 1L, "Pix", "", 200D, "obs"}, Values("Select * From Contas"))
+        Fundo("Caixa", "500")
+        Assert.Equal({"Conta cadastrada com sucesso"}, Conta(classificacao, "Caixa", CStr(120.4D)))
+        Assert.Equal({1L, classificacao, "Loja", "10/01/2027", "À vista", "Caixa", "Brasil", "1", 1L, "Pix", "", 120.4D, "obs"}, Values("Select * From Contas"))
+        Conta(classificacao, "Caixa", "300")
         Assert.Equal({vlAtual}, Values("Select VLAtual From CentroCusto"))
     End Sub
 

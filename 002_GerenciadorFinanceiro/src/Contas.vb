@@ -31,9 +31,11 @@ Public Class Contas
             Executar("Insert Into Contas(Classificacao, Origem, DataVencimento, Condicao, NomeCentroCusto, Procedencia, Parcelas, QuantidadeParcelas, MeioPagamento, ImagemComprovante, Valor, Observacoes) Values (@0, @1, @2, @3, @4, @5, @6, @7, @8, @9, @10, @11)",
                      ComboBox1.Text, TextBox1.Text, TextBox2.Text, TextBox3.Text, ComboBox2.Text, TextBox4.Text, TextBox5.Text, TextBox6.Text, TextBox7.Text, TextBox10.Text, Valor, TextBox9.Text)
             ' The opposite of ConsultaContas.ExecutarDelete: a bill "A Receber" adds its value to
-            ' the cost centre and "A Pagar" takes it out.
+            ' the cost centre and "A Pagar" takes it out, in Decimal as there.
             If ComboBox1.Text = "A Pagar" Then Valor = -Valor
-            If ComboBox1.Text <> "" Then Executar("Update CentroCusto SET VLAtual = VLAtual + @0 Where NomeFundo = @1", Valor, ComboBox2.Text)
+            For Each fundo As DataRow In Tabela("Select VLAtual From CentroCusto Where NomeFundo = @0", ComboBox2.Text).Rows
+                If ComboBox1.Text <> "" Then Executar("Update CentroCusto SET VLAtual = @0 Where NomeFundo = @1", CDec(fundo("VLAtual")) + Valor, ComboBox2.Text)
+            Next
             MsgBox("Conta cadastrada com sucesso")
         Catch ex As Exception
             MsgBox("Erro ao acessar o banco de dados: " & ex.Message)
