@@ -26,8 +26,14 @@ Public Class ContasAuthManagerTests
     Sub CriarUsuarioMakesAuthDbAndInsertsTheUser()
         Dim shown = CriarUsuario("maria", "segredo1", "segredo1")
         Assert.Equal({"Criação de Tabelas de Autenticação - Sucesso", "Usuário Gerado com sucesso"}, shown)
+        Assert.Empty(Application.OpenForms.OfType(Of CriarUsuario))
         Dim user = Rows(Auth, "Select Login, Senha From Auth").Cast(Of DataRow).Single()
-        Assert.Equal({"maria", "segredo1"}, user.ItemArray)
+        Assert.Equal("maria", user("Login"))
+        ' Senha keeps "salt:hash" in Base64: PBKDF2 with HMAC-SHA256, 100000 iterations, 32 bytes.
+        Dim partes = CStr(user("Senha")).Split(":"c)
+        Using pbkdf2 As New Security.Cryptography.Rfc2898DeriveBytes("segredo1", Convert.FromBase64String(partes(0)), 100000, Security.Cryptography.HashAlgorithmName.SHA256)
+            Assert.Equal(partes(1), Convert.ToBase64String(pbkdf2.GetBytes(32)))
+        End Using
     End Sub
 
     <Theory>
@@ -39,6 +45,8 @@ Public Class ContasAuthManagerTests
         CriarUsuario("maria", "segredo1", "segredo1")
         Assert.Equal({message}, CriarUsuario(login, senha, confirma))
         Assert.Equal(1, Rows(Auth, "Select * From Auth").Count)
+        ' The form stays open with what was typed, to be corrected.
+        Assert.Equal(login, Ctl(Of TextBox)(Find(Of CriarUsuario)(), "TextBox1").Text)
     End Sub
 
     <Fact>

@@ -127,6 +127,16 @@ Public Class GerenciadorFinanceiroTests
     End Sub
 
     <Fact>
+    Sub ConsultarCentroCustoWithNoCostCentreOpensAndRefusesItsOperations()
+        Click(Main(), "Button7")
+        Dim f = Find(Of ConsultaCentroCusto)()
+        Assert.Equal(0, Grid(f).Rows.Count)
+        Type(f, "TextBox2", "250")
+        Assert.StartsWith("Erro ao atualizar valor do Centro de Custo ", Click(f, "Button2").Single())
+        Assert.Equal({"Deseja Prosseguir com alteração conforme os dados inseridos?", "Selecione um Centro de Custo para ser Deletado"}, Click(f, "Button3", DialogResult.Yes))
+    End Sub
+
+    <Fact>
     Sub RealizarOperacaoAddsToVLAtualAndCountsQuantEachTime()
         Fundo("Caixa", "1000")
         For Each quant In {2L, 3L, 4L}
@@ -137,6 +147,9 @@ Public Class GerenciadorFinanceiroTests
             Assert.Equal({CStr(vlAtual), "Dados gerado com sucesso, entre novamente para atualização de valores"}, Click(f, "Button2"))
             Assert.Equal({CDbl(vlAtual), quant}, Values("Select VLAtual, Quant From CentroCusto"))
         Next
+        Click(Main(), "Button7")
+        Assert.StartsWith("Erro ao atualizar valor do Centro de Custo ", Click(Find(Of ConsultaCentroCusto), "Button2").Single())
+        Assert.Equal({1750.0, 4L}, Values("Select VLAtual, Quant From CentroCusto"))
     End Sub
 
     <Fact>
@@ -177,6 +190,24 @@ Public Class GerenciadorFinanceiroTests
                      Click(Find(Of ConsultaContas), "Button3", DialogResult.Yes))
         Assert.Empty(Values("Select * From Contas"))
         Assert.Equal({vlAtual}, Values("Select VLAtual From CentroCusto"))
+    End Sub
+
+    <Fact>
+    Sub DeletarContaThatTheDatabaseRefusesLeavesVLAtual()
+        Fundo("Caixa", "1000")
+        Conta("A Pagar", "Caixa", "200")
+        Using conn As New SQLiteConnection(Db)
+            conn.Open()
+            Using cmd As New SQLiteCommand("Create Trigger Recusa Before Delete On Contas Begin Select Raise(Abort, 'conta recusada'); End", conn)
+                cmd.ExecuteNonQuery()
+            End Using
+        End Using
+        Click(Main(), "Button8")
+        Dim shown = Click(Find(Of ConsultaContas), "Button3", DialogResult.Yes)
+        Assert.Equal(2, shown.Count)
+        Assert.StartsWith("Erro ao acessar o banco de dados: ", shown(1))
+        Assert.Contains("conta recusada", shown(1))
+        Assert.Equal({1L, 800.0}, Values("Select Count(*), VLAtual From Contas, CentroCusto"))
     End Sub
 
     <Fact>

@@ -9,7 +9,6 @@ Public Class CriarUsuario
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
         DatabaseAuth()
         CheckComplext()
-        Me.Close()
     End Sub
     Sub CheckComplext()
         Try
@@ -112,19 +111,22 @@ Public Class CriarUsuario
                 End Using
             End Using
 
-            Dim conn2 As New SQLiteConnection
-            conn2.ConnectionString = "Data Source=Auth.db;Version=3;Password=DB_PASSWORD_PLACEHOLDER"
-            conn2.Open()
-            conn2.ChangePassword("DB_PASSWORD_PLACEHOLDER")
-            Dim command2 As SQLiteCommand = conn2.CreateCommand
-            command2.CommandText = "Insert Into Auth(Login,Senha) Values (@Login, @Senha)"
-            command2.Parameters.AddWithValue("@Login", TextBox1.Text)
-            command2.Parameters.AddWithValue("@Senha", TextBox2.Text)
-            command2.ExecuteNonQuery()
-            command2.Dispose()
-            conn2.Close()
+            Using conn2 As New SQLiteConnection
+                conn2.ConnectionString = "Data Source=Auth.db;Version=3;Password=DB_PASSWORD_PLACEHOLDER"
+                conn2.Open()
+                conn2.ChangePassword("DB_PASSWORD_PLACEHOLDER")
+                Using command2 As SQLiteCommand = conn2.CreateCommand
+                    command2.CommandText = "Insert Into Auth(Login,Senha) Values (@Login, @Senha)"
+                    command2.Parameters.AddWithValue("@Login", TextBox1.Text)
+                    command2.Parameters.AddWithValue("@Senha", HashSenha(TextBox2.Text))
+                    command2.ExecuteNonQuery()
+                    command2.Dispose()
+                End Using
+                conn2.Close()
+            End Using
 
             MsgBox("Usuário Gerado com sucesso")
+            Me.Close()
 
         Catch ex As Exception
             MsgBox("Sem sucesso: " & ex.Message)
@@ -142,6 +144,15 @@ Public Class CriarUsuario
         Dim PCHAR As String = "X"
         TextBox3.PasswordChar = PCHAR
     End Sub
+    ''' <summary>
+    ''' The password is stored as "salt:hash", both in Base64: PBKDF2 with HMAC-SHA256, a random
+    ''' 16-byte salt, 100000 iterations and a 32-byte hash.
+    ''' </summary>
+    Function HashSenha(senha As String) As String
+        Using pbkdf2 As New Rfc2898DeriveBytes(senha, 16, 100000, HashAlgorithmName.SHA256)
+            Return Convert.ToBase64String(pbkdf2.Salt) & ":" & Convert.ToBase64String(pbkdf2.GetBytes(32))
+        End Using
+    End Function
     Sub DatabaseAuth()
         Dim dbfile As String = "Auth.db"
         Dim sconAuth As String = "Data Source=Auth.db;Version=3;Password=DB_PASSWORD_PLACEHOLDER"

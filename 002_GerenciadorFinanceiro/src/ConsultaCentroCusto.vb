@@ -13,7 +13,6 @@ Public Class ConsultaCentroCusto
         DataGridView1.Columns(4).HeaderCell.Value = "Valor Atual"
         DataGridView1.Columns(5).HeaderCell.Value = "Quantidade de Transações"
 
-        ' Needs a current row. With an empty table, CurrentRow is Nothing and loading fails.
         Call PegaVlAtual()
 
     End Sub
@@ -24,15 +23,16 @@ Public Class ConsultaCentroCusto
 
             ' A relative data source resolves against the process working directory.
             sConnectionString = "Data Source=database.db;Version=3;Password=<DB_PASSWORD>" ' Estabelecemos a string de conexão.
-            Dim myConnection As New SQLiteConnection(sConnectionString) ' Instanciamos a conexão com um provider do tipo SQLiteConnection. 
-            myConnection.Open()
-            Dim myCommand As New SQLiteDataAdapter("Select * FROM CentroCusto", myConnection)
-            Dim myDataSet As New DataSet("Northwind") ' Instanciamos um DataSet. DataSet é uma cache de dados.
-            myCommand.Fill(myDataSet, "CentroCusto") ' Preenchemos o DataSet com os dados obtidos a partir da execução do SELECT.
-            ' The grid shows an in-memory copy. Later updates do not refresh it, which is why the
-            ' form closes after saving.
-            DataGridView1.DataSource = myDataSet.Tables("CentroCusto") ' Ligamos o DataGridView1 à tabela CentroCusto do DataSet.
-            myConnection.Close() ' Fechamos a conexão.
+            Using myConnection As New SQLiteConnection(sConnectionString) ' Instanciamos a conexão com um provider do tipo SQLiteConnection. 
+                myConnection.Open()
+                Dim myCommand As New SQLiteDataAdapter("Select * FROM CentroCusto", myConnection)
+                Dim myDataSet As New DataSet("Northwind") ' Instanciamos um DataSet. DataSet é uma cache de dados.
+                myCommand.Fill(myDataSet, "CentroCusto") ' Preenchemos o DataSet com os dados obtidos a partir da execução do SELECT.
+                ' The grid shows an in-memory copy. Later updates do not refresh it, which is why the
+                ' form closes after saving.
+                DataGridView1.DataSource = myDataSet.Tables("CentroCusto") ' Ligamos o DataGridView1 à tabela CentroCusto do DataSet.
+                myConnection.Close() ' Fechamos a conexão.
+            End Using
 
         Catch e As Exception
             MsgBox("Erro ao acessar o banco de dados: " & e.Message) ' Caso ocorra algum erro, exibimos uma mensagem de erro para o usuário.
@@ -55,6 +55,8 @@ Public Class ConsultaCentroCusto
 
         Consult = 0
         Dim ID As Integer
+        ' With no cost centre in the list there is no current row, and nothing to read.
+        If DataGridView1.CurrentRow Is Nothing Then Exit Sub
         ID = DataGridView1.CurrentRow.Cells(0).Value.ToString()
 
         Dim mySQLiteConnectionString = "Data Source=database.db;Version=3;Password=<DB_PASSWORD>"
@@ -100,50 +102,53 @@ Public Class ConsultaCentroCusto
         End If
 
 
-        Dim ID As Integer
-
-        ID = DataGridView1.CurrentRow.Cells(0).Value.ToString()
-        ' Text is converted to Decimal using the current culture's separators. Empty or
-        ' non-numeric text throws here, before the Try, so nothing is written.
-        Injetar = TextBox2.Text
-
-        If Consult = 1 Or Consult = 0 Then
-            VLAtual = VLInicial + Injetar
-        ElseIf Consult > 1 Then
-
-            ' Adds the entered amount to the stored current value, e.g. 100.00 + 25.50 = 125.50.
-            VLAtual += +Injetar
-        End If
-        VLAtual = VLAtual.ToString
-
         Try
-            Dim cnn As New SQLiteConnection
+            Dim ID As Integer
 
-            cnn.ConnectionString = "Data Source=database.db;Version=3;Password=<DB_PASSWORD>"
-            cnn.Open()
+            ' With no cost centre in the list, CurrentRow is Nothing and this throws.
+            ID = DataGridView1.CurrentRow.Cells(0).Value.ToString()
+            ' Text is converted to Decimal using the current culture's separators. Empty or
+            ' non-numeric text throws here, inside the Try, so only the error is shown and nothing
+            ' is written.
+            Injetar = TextBox2.Text
 
-            cnn.ChangePassword("<DB_PASSWORD>")
+            If Consult = 1 Or Consult = 0 Then
+                VLAtual = VLInicial + Injetar
+            ElseIf Consult > 1 Then
 
-            Dim cm1 As SQLiteCommand
-            cm1 = cnn.CreateCommand
+                ' Adds the entered amount to the stored current value, e.g. 100.00 + 25.50 = 125.50.
+                VLAtual += +Injetar
+            End If
+            VLAtual = VLAtual.ToString
 
-            MsgBox(VLAtual)
+            Using cnn As New SQLiteConnection
 
-            ' Value and count are written by two separate UPDATEs with no transaction. If the
-            ' second fails, the new value stays stored with the old count.
-            cm1.CommandText = "Update CentroCusto SET VLAtual= @VLAtual Where ID =@ID"
-            cm1.Parameters.AddWithValue("@VLAtual", VLAtual)
-            cm1.Parameters.AddWithValue("@ID", ID)
-            cm1.ExecuteNonQuery()
-            cm1.Parameters.Clear()
-            cm1.CommandText = "Update CentroCusto SET Quant= @Quant Where ID =@ID"
-            ' Consult carries the count after the increment above.
-            cm1.Parameters.AddWithValue("@Quant", Consult)
-            cm1.Parameters.AddWithValue("@ID", ID)
-            cm1.ExecuteNonQuery()
+                cnn.ConnectionString = "Data Source=database.db;Version=3;Password=<DB_PASSWORD>"
+                cnn.Open()
 
-            cm1.Dispose()
-            cnn.Close()
+                cnn.ChangePassword("<DB_PASSWORD>")
+
+                Dim cm1 As SQLiteCommand
+                cm1 = cnn.CreateCommand
+
+                MsgBox(VLAtual)
+
+                ' Value and count are written by two separate UPDATEs with no transaction. If the
+                ' second fails, the new value stays stored with the old count.
+                cm1.CommandText = "Update CentroCusto SET VLAtual= @VLAtual Where ID =@ID"
+                cm1.Parameters.AddWithValue("@VLAtual", VLAtual)
+                cm1.Parameters.AddWithValue("@ID", ID)
+                cm1.ExecuteNonQuery()
+                cm1.Parameters.Clear()
+                cm1.CommandText = "Update CentroCusto SET Quant= @Quant Where ID =@ID"
+                ' Consult carries the count after the increment above.
+                cm1.Parameters.AddWithValue("@Quant", Consult)
+                cm1.Parameters.AddWithValue("@ID", ID)
+                cm1.ExecuteNonQuery()
+
+                cm1.Dispose()
+                cnn.Close()
+            End Using
             MsgBox("Dados gerado com sucesso, entre novamente para atualização de valores")
             Close()
 
@@ -172,29 +177,31 @@ Public Class ConsultaCentroCusto
     Sub ExecutarDelete()
         Dim IDD As Integer
 
-        IDD = DataGridView1.CurrentRow.Cells(0).Value.ToString()
-        If IDD = 1 Then
+        ' With no cost centre in the list there is no current row, and IDD stays 0.
+        If DataGridView1.CurrentRow IsNot Nothing Then IDD = DataGridView1.CurrentRow.Cells(0).Value.ToString()
+        If IDD = 1 Or IDD = 0 Then
             MsgBox("Selecione um Centro de Custo para ser Deletado")
             Exit Sub
         End If
 
         Try
 
-            Dim cnn As New SQLiteConnection
-            cnn.ConnectionString = "Data Source=database.db;Version=3;Password=<DB_PASSWORD>"
-            cnn.Open()
-            cnn.ChangePassword("<DB_PASSWORD>")
+            Using cnn As New SQLiteConnection
+                cnn.ConnectionString = "Data Source=database.db;Version=3;Password=<DB_PASSWORD>"
+                cnn.Open()
+                cnn.ChangePassword("<DB_PASSWORD>")
 
-            Dim cm1 As SQLiteCommand
-            cm1 = cnn.CreateCommand
+                Dim cm1 As SQLiteCommand
+                cm1 = cnn.CreateCommand
 
-            cm1.CommandText = "Delete FROM CentroCusto
+                cm1.CommandText = "Delete FROM CentroCusto
                 Where ID=@ID"
-            cm1.Parameters.AddWithValue("@ID", IDD)
+                cm1.Parameters.AddWithValue("@ID", IDD)
 
-            cm1.ExecuteNonQuery()
-            cm1.Dispose()
-            cnn.Close()
+                cm1.ExecuteNonQuery()
+                cm1.Dispose()
+                cnn.Close()
+            End Using
             MsgBox("Centro de Custo deletado com sucesso")
         Catch e As Exception
             MsgBox("Erro ao acessar o banco de dados: " & e.Message) ' Caso ocorra algum erro, exibimos uma mensagem de erro para o usuário.

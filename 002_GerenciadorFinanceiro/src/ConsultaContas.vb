@@ -6,23 +6,23 @@ Public Class ConsultaContas
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
         Try
             sConnectionString = "Data Source=database.db;Version=3;Password=<DB_PASSWORD>"
-            Dim conn As SQLiteConnection = New SQLiteConnection(sConnectionString)
+            Using conn As New SQLiteConnection(sConnectionString)
 
-            conn.Open()
+                conn.Open()
 
-            Dim da As SQLiteDataAdapter
+                Dim da As SQLiteDataAdapter
 
-            ' With no wildcards, LIKE matches the combo text exactly, ignoring ASCII case. An
-            ' empty combo matches only an empty Classificacao.
-            da = New SQLiteDataAdapter("Select * FROM Contas Where Classificacao Like @classificacao", conn)
-            da.SelectCommand.Parameters.AddWithValue("@classificacao", ComboBox1.Text)
-            Dim ds As New DataSet("Northwind")
+                ' With no wildcards, LIKE matches the combo text exactly, ignoring ASCII case. An
+                ' empty combo matches only an empty Classificacao.
+                da = New SQLiteDataAdapter("Select * FROM Contas Where Classificacao Like @classificacao", conn)
+                da.SelectCommand.Parameters.AddWithValue("@classificacao", ComboBox1.Text)
+                ' Refills the table the grid is bound to, so the columns set on load stay as they are.
+                Dim contas As DataTable = DataGridView1.DataSource
+                contas.Clear()
+                da.Fill(contas)
 
-            da.Fill(ds, "Contas")
-
-            DataGridView1.DataSource = ds.Tables("Contas")
-
-            conn.Close()
+                conn.Close()
+            End Using
         Catch ex As Exception
             MsgBox("Erro ao acessar o banco de dados: " & ex.Message)
         End Try
@@ -52,20 +52,21 @@ Public Class ConsultaContas
     Private Sub carregadados()
         Try
             sConnectionString = "Data Source=database.db;Version=3;Password=<DB_PASSWORD>"
-            Dim conn As SQLiteConnection = New SQLiteConnection(sConnectionString)
+            Using conn As New SQLiteConnection(sConnectionString)
 
-            conn.Open()
+                conn.Open()
 
-            Dim da As SQLiteDataAdapter
+                Dim da As SQLiteDataAdapter
 
-            da = New SQLiteDataAdapter("Select * FROM Contas", conn)
-            Dim ds As New DataSet("Northwind")
+                da = New SQLiteDataAdapter("Select * FROM Contas", conn)
+                Dim ds As New DataSet("Northwind")
 
-            da.Fill(ds, "Contas")
+                da.Fill(ds, "Contas")
 
-            DataGridView1.DataSource = ds.Tables("Contas")
+                DataGridView1.DataSource = ds.Tables("Contas")
 
-            conn.Close()
+                conn.Close()
+            End Using
         Catch ex As Exception
             MsgBox("Erro ao acessar o banco de dados: " & ex.Message)
         End Try
@@ -113,24 +114,27 @@ Public Class ConsultaContas
             MsgBox("Selecione uma conta para ser deletada")
         Else
             Try
-                Dim connection As New SQLiteConnection()
+                Using connection As New SQLiteConnection()
 
-                connection.ConnectionString = _
-                       "Data Source=database.db;Version=3;Password=<DB_PASSWORD>"
-                connection.Open()
-                connection.ChangePassword("<DB_PASSWORD>")
-                Dim command As SQLiteCommand
-                command = connection.CreateCommand()
-                command.CommandText = "Delete FROM Contas
+                    connection.ConnectionString = _
+                           "Data Source=database.db;Version=3;Password=<DB_PASSWORD>"
+                    connection.Open()
+                    connection.ChangePassword("<DB_PASSWORD>")
+                    Dim command As SQLiteCommand
+                    command = connection.CreateCommand()
+                    command.CommandText = "Delete FROM Contas
                 Where ID=@id"
-                command.Parameters.AddWithValue("@id", id)
-                command.ExecuteNonQuery()
-                command.Dispose()
+                    command.Parameters.AddWithValue("@id", id)
+                    command.ExecuteNonQuery()
+                    command.Dispose()
 
-                connection.Close()
+                    connection.Close()
+                End Using
                 MsgBox("Conta deletada com sucesso")
             Catch ex As Exception
                 MsgBox("Erro ao acessar o banco de dados: " & ex.Message)
+                ' The bill was not deleted, so the fund's balance stays as it is.
+                Exit Sub
             End Try
 
             'Efetuar o calculo da volta/retirada do dinheiro para o centro de custo
@@ -176,22 +180,23 @@ Public Class ConsultaContas
             End Using
 
             Try
-                Dim connection As New SQLiteConnection()
+                Using connection As New SQLiteConnection()
 
-                connection.ConnectionString = _
-                       "Data Source=database.db;Version=3;Password=<DB_PASSWORD>"
-                connection.Open()
-                connection.ChangePassword("<DB_PASSWORD>")
-                Dim command As SQLiteCommand
-                command = connection.CreateCommand()
-                ' Every CentroCusto row with this fund name gets the same new balance.
-                command.CommandText = "Update CentroCusto SET VLAtual= @valor where NomeFundo=@fundo"
-                command.Parameters.AddWithValue("@valor", AtualCentroCusto)
-                command.Parameters.AddWithValue("@fundo", FundoDela)
-                command.ExecuteNonQuery()
-                command.Dispose()
+                    connection.ConnectionString = _
+                           "Data Source=database.db;Version=3;Password=<DB_PASSWORD>"
+                    connection.Open()
+                    connection.ChangePassword("<DB_PASSWORD>")
+                    Dim command As SQLiteCommand
+                    command = connection.CreateCommand()
+                    ' Every CentroCusto row with this fund name gets the same new balance.
+                    command.CommandText = "Update CentroCusto SET VLAtual= @valor where NomeFundo=@fundo"
+                    command.Parameters.AddWithValue("@valor", AtualCentroCusto)
+                    command.Parameters.AddWithValue("@fundo", FundoDela)
+                    command.ExecuteNonQuery()
+                    command.Dispose()
 
-                connection.Close()
+                    connection.Close()
+                End Using
 
             Catch ex As Exception
                 MsgBox("Erro: " & ex.Message)

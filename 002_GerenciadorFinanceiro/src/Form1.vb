@@ -33,28 +33,28 @@ Public Class Form1
 
         ProgressBar.Show()
         ProgressBar.Label1.Text = "Aguarde - Verificando Banco de Dados"
-        ProgressBar.ProgressBar1.Step = 20
+        ProgressBar.ProgressBar1.Value = 20
 
 
         ' Formats the connection string in place, so this must run before any database call; once
         ' the placeholder is replaced, a second format leaves the string unchanged.
         connectionString = String.Format(connectionString, configDb)
 
-        ProgressBar.ProgressBar1.Step = 40
+        ProgressBar.ProgressBar1.Value = 40
 
         ' The file check runs before table creation, and a failure here is only reported, so table
         ' creation still runs.
         create_sqlite_database()
 
-        ProgressBar.ProgressBar1.Step = 50
+        ProgressBar.ProgressBar1.Value = 50
 
         ProgressBar.Label1.Text = "Criando Tabelas"
 
-        ProgressBar.ProgressBar1.Step = 70
+        ProgressBar.ProgressBar1.Value = 70
 
         create_config_table()
 
-        ProgressBar.ProgressBar1.Step = 100
+        ProgressBar.ProgressBar1.Value = 100
 
         ProgressBar.Close()
 
