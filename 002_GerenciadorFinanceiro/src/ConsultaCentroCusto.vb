@@ -64,14 +64,14 @@ Public Class ConsultaCentroCusto
         Using connection As New SQLiteConnection(mySQLiteConnectionString)
 
 
-            Dim variaveldede = "SELECT VlAtual,Quant FROM Centrocusto where id=@id"
+            Dim query = "SELECT VlAtual,Quant FROM Centrocusto where id=@id"
 
 
             connection.Open()
 
 
             Using cmdr As SQLiteCommand = connection.CreateCommand()
-                cmdr.CommandText = variaveldede
+                cmdr.CommandText = query
                 ' The id is passed as a parameter, not concatenated into the SQL.
                 cmdr.Parameters.AddWithValue("@id", ID)
                 Using reader As SQLiteDataReader = cmdr.ExecuteReader()
@@ -95,11 +95,7 @@ Public Class ConsultaCentroCusto
 
         Call PegaVlAtual()
 
-        If Consult = 0 Or Consult = 1 Then
-            Consult += 1
-        Else
-            Consult += 1
-        End If
+        Consult += 1
 
 
         Try
@@ -117,9 +113,8 @@ Public Class ConsultaCentroCusto
             ElseIf Consult > 1 Then
 
                 ' Adds the entered amount to the stored current value, e.g. 100.00 + 25.50 = 125.50.
-                VLAtual += +Injetar
+                VLAtual += Injetar
             End If
-            VLAtual = VLAtual.ToString
 
             Using cnn As New SQLiteConnection
 
