@@ -136,13 +136,11 @@ Public Class CriarUsuario
     End Sub
 
     Private Sub TextBox2_TextChanged(sender As Object, e As EventArgs) Handles TextBox2.TextChanged
-        Dim PCHAR As String = "X"
-        TextBox2.PasswordChar = PCHAR
+        TextBox2.PasswordChar = "X"c
     End Sub
 
     Private Sub TextBox3_TextChanged(sender As Object, e As EventArgs) Handles TextBox3.TextChanged
-        Dim PCHAR As String = "X"
-        TextBox3.PasswordChar = PCHAR
+        TextBox3.PasswordChar = "X"c
     End Sub
     ''' <summary>
     ''' The password is stored as "salt:hash", both in Base64: PBKDF2 with HMAC-SHA256, a random
@@ -156,7 +154,7 @@ Public Class CriarUsuario
     Sub DatabaseAuth()
         Dim dbfile As String = "Auth.db"
         Dim sconAuth As String = "Data Source=Auth.db;Version=3;Password=DB_PASSWORD_PLACEHOLDER"
-        Dim DeckQuery As String = "CREATE TABLE  IF NOT EXISTS Auth('ID' INTEGER PRIMARY KEY AUTOINCREMENT,'Login' TEXT NOT NULL UNIQUE,'Senha' TEXT );"
+        Dim createQuery As String = "CREATE TABLE  IF NOT EXISTS Auth('ID' INTEGER PRIMARY KEY AUTOINCREMENT,'Login' TEXT NOT NULL UNIQUE,'Senha' TEXT );"
         Dim FileExists As Boolean = My.Computer.FileSystem.FileExists(dbfile)
         If Not FileExists Then
 
@@ -164,7 +162,7 @@ Public Class CriarUsuario
                 SQLiteConnection.CreateFile(dbfile)
                 Using c As SQLiteConnection = New SQLiteConnection(sconAuth)
                     c.Open()
-                    Using cmd As SQLiteCommand = New SQLiteCommand(DeckQuery, c)
+                    Using cmd As SQLiteCommand = New SQLiteCommand(createQuery, c)
                         cmd.ExecuteNonQuery()
                         c.Close()
                     End Using
