@@ -109,13 +109,6 @@ Public Class Form1
                     conn2.Close()
                 End Using
             End Using
-            Using conexao As New SQLiteConnection(connectionString)
-                conexao.Open()
-                Using criar4 As New SQLiteCommand(query, conexao)
-                    criar4.ExecuteNonQuery()
-                    conexao.Close()
-                End Using
-            End Using
             Using c2 As New SQLiteConnection(connectionString)
                 c2.Open()
                 Using createCmd As New SQLiteCommand(query2, c2)
